@@ -99,7 +99,7 @@ Namespace ServiceReference1
             errorDescrption = retVal.errorDescrption
             ' The array is handed back exactly as the response carried it. No copy is made and no
             ' check for Nothing happens here.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -121,7 +121,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.sendDelayedMessageToPhoneNumbersResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendDelayedMessageToPhoneNumbers(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -142,7 +142,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.sendDelayedMessagesToContactsIdsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendDelayedMessagesToContactsIds(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -160,7 +160,7 @@ Namespace ServiceReference1
             inValue.contactId = contactId
             inValue.contactsListId = contactsListId
             Dim retVal As CalraVex.ServiceReference1.associateContactToContactsListResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).associateContactToContactsList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -179,7 +179,7 @@ Namespace ServiceReference1
             inValue.contactsIds = contactsIds
             inValue.contactsListId = contactsListId
             Dim retVal As CalraVex.ServiceReference1.associateContactsToContactsListResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).associateContactsToContactsList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -196,7 +196,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobsList = jobsList
             Dim retVal As CalraVex.ServiceReference1.findAllJobsMessagesCountByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findAllJobsMessagesCountByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -214,7 +214,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.carrierId = carrierId
             Dim retVal As CalraVex.ServiceReference1.getTTSGivingUpMinutesByCarrierResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getTTSGivingUpMinutesByCarrier(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -232,7 +232,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.recallIncompleteAndNoAnswerMessagesByJobResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).recallIncompleteAndNoAnswerMessagesByJob(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -249,7 +249,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.recallIncompleteTTSJobsWithSMSResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).recallIncompleteTTSJobsWithSMS(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -266,7 +266,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.storeTTSIncompleteMessagesByJobResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).storeTTSIncompleteMessagesByJob(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -288,7 +288,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.sendMessagesResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendMessages(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -305,7 +305,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.contact = contact
             Dim retVal As CalraVex.ServiceReference1.createContactResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).createContact(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -323,7 +323,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.contact = contact
             Dim retVal As CalraVex.ServiceReference1.updateContactResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).updateContact(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -340,7 +340,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.contactId = contactId
             Dim retVal As CalraVex.ServiceReference1.getContactResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getContact(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -353,7 +353,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.getContactsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getContacts(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -370,7 +370,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.contactId = contactId
             Dim retVal As CalraVex.ServiceReference1.deleteContactResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).deleteContact(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -387,7 +387,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.findJobResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findJob(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -405,7 +405,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.stringToMAC = stringToMAC
             Dim retVal As CalraVex.ServiceReference1.getMACResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getMAC(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -431,7 +431,7 @@ Namespace ServiceReference1
             inValue.orario = orario
             inValue.codAut = codAut
             Dim retVal As CalraVex.ServiceReference1.buyCreditResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).buyCredit(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -447,7 +447,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.getJobsStatusResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getJobsStatus(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -469,7 +469,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.checkJobAdmissibilityResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).checkJobAdmissibility(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -488,7 +488,7 @@ Namespace ServiceReference1
             inValue.dalrebexMessages = dalrebexMessages
             inValue.jobType = jobType
             Dim retVal As CalraVex.ServiceReference1.checkUserCreditResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).checkUserCredit(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -507,7 +507,7 @@ Namespace ServiceReference1
             inValue.dalrebexMessages = dalrebexMessages
             inValue.jobType = jobType
             Dim retVal As CalraVex.ServiceReference1.checkSingleMessageUserCreditResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).checkSingleMessageUserCredit(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -528,7 +528,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.sendDelayedMessagesResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendDelayedMessages(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -550,7 +550,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.sendMessagesToContactsIdsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendMessagesToContactsIds(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -572,7 +572,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.sendMessagesToListsIdsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendMessagesToListsIds(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -594,7 +594,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.sendDelayedMessagesToListsIdsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendDelayedMessagesToListsIds(inValue)
             exitCode = retVal.exitCode
             errorDescrption = retVal.errorDescrption
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -612,7 +612,7 @@ Namespace ServiceReference1
             inValue.listName = listName
             inValue.listDescription = listDescription
             Dim retVal As CalraVex.ServiceReference1.createContactsListResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).createContactsList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -629,7 +629,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.contactsListId = contactsListId
             Dim retVal As CalraVex.ServiceReference1.deleteContactsListResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).deleteContactsList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -646,7 +646,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.listId = listId
             Dim retVal As CalraVex.ServiceReference1.getContactsListResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getContactsList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -659,7 +659,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.getContactsListsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getContactsLists(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -676,7 +676,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.listId = listId
             Dim retVal As CalraVex.ServiceReference1.getContactsByContactsListResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getContactsByContactsList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -689,7 +689,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.findPendingMessagesResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findPendingMessages(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -708,7 +708,7 @@ Namespace ServiceReference1
             inValue.lastJobsNumber = lastJobsNumber
             inValue.offset = offset
             Dim retVal As CalraVex.ServiceReference1.findCompletedMessagesResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findCompletedMessages(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -721,7 +721,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.findPendingJobsByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findPendingJobsByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -740,7 +740,7 @@ Namespace ServiceReference1
             inValue.limit = limit
             inValue.offset = offset
             Dim retVal As CalraVex.ServiceReference1.findCompletedJobsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findCompletedJobs(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -758,7 +758,7 @@ Namespace ServiceReference1
             inValue.limit = limit
             inValue.offset = offset
             Dim retVal As CalraVex.ServiceReference1.findCompletedJobsByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findCompletedJobsByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -771,7 +771,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.findJobsInErrorByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findJobsInErrorByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -792,7 +792,7 @@ Namespace ServiceReference1
             inValue.lastJobsNumber = lastJobsNumber
             inValue.offset = offset
             Dim retVal As CalraVex.ServiceReference1.findJobsByUserAndDateResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findJobsByUserAndDate(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -810,7 +810,7 @@ Namespace ServiceReference1
             inValue.lastJobsNumber = lastJobsNumber
             inValue.offset = offset
             Dim retVal As CalraVex.ServiceReference1.findJobsByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findJobsByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -828,7 +828,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.carrierId = carrierId
             Dim retVal As CalraVex.ServiceReference1.getTTSAttemptsByCarrierResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getTTSAttemptsByCarrier(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -846,7 +846,7 @@ Namespace ServiceReference1
             inValue.fromDate = fromDate
             inValue.toDate = toDate
             Dim retVal As CalraVex.ServiceReference1.findMessagesByUserAndDateResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findMessagesByUserAndDate(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -859,7 +859,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.findMessagesWithErrorsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findMessagesWithErrors(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -873,24 +873,24 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.findMessagesByJobResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findMessagesByJob(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function getMelmerexSubject(ByVal request As CalraVex.ServiceReference1.getMelmerexSubjectRequest) As CalraVex.ServiceReference1.getMelmerexSubjectResponse Implements CalraVex.ServiceReference1.PMFWS.getMelmerexSubject
-            Return MyBase.Channel.getMelmerexSubject(request)
+        Public Function getGajaxSubject(ByVal request As CalraVex.ServiceReference1.getGajaxSubjectRequest) As CalraVex.ServiceReference1.getGajaxSubjectResponse Implements CalraVex.ServiceReference1.PMFWS.getGajaxSubject
+            Return MyBase.Channel.getGajaxSubject(request)
         End Function
         
         ''' <summary>
         ''' Returns a subject for subjectId.
         ''' </summary>
-        Public Function getMelmerexSubject(ByVal username As String, ByVal password As String, ByVal subjectId As Integer) As CalraVex.ServiceReference1.subject
-            Dim inValue As CalraVex.ServiceReference1.getMelmerexSubjectRequest = New CalraVex.ServiceReference1.getMelmerexSubjectRequest()
+        Public Function getGajaxSubject(ByVal username As String, ByVal password As String, ByVal subjectId As Integer) As CalraVex.ServiceReference1.subject
+            Dim inValue As CalraVex.ServiceReference1.getGajaxSubjectRequest = New CalraVex.ServiceReference1.getGajaxSubjectRequest()
             inValue.username = username
             inValue.password = password
             inValue.subjectId = subjectId
-            Dim retVal As CalraVex.ServiceReference1.getMelmerexSubjectResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getMelmerexSubject(inValue)
-            Return retVal.@return
+            Dim retVal As CalraVex.ServiceReference1.getGajaxSubjectResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getGajaxSubject(inValue)
+            Return retVal.[return]
         End Function
         
         ''' <summary>
@@ -912,7 +912,7 @@ Namespace ServiceReference1
             Dim inValue As CalraVex.ServiceReference1.getUserIdByVatRequest = New CalraVex.ServiceReference1.getUserIdByVatRequest()
             inValue.vatCode = vatCode
             Dim retVal As CalraVex.ServiceReference1.getUserIdByVatResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getUserIdByVat(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -927,7 +927,7 @@ Namespace ServiceReference1
             Dim inValue As CalraVex.ServiceReference1.getUserIdByPtcRequest = New CalraVex.ServiceReference1.getUserIdByPtcRequest()
             inValue.ptCode = ptCode
             Dim retVal As CalraVex.ServiceReference1.getUserIdByPtcResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getUserIdByPtc(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -949,7 +949,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.createNewDalrebexUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).createNewDalrebexUser(inValue)
             exitCode = retVal.exitCode
             errorDescription = retVal.errorDescription
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -964,7 +964,7 @@ Namespace ServiceReference1
             Dim inValue As CalraVex.ServiceReference1.isUsernameAvailableRequest = New CalraVex.ServiceReference1.isUsernameAvailableRequest()
             inValue.username = username
             Dim retVal As CalraVex.ServiceReference1.isUsernameAvailableResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).isUsernameAvailable(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -977,7 +977,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.getFaresByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getFaresByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -992,7 +992,7 @@ Namespace ServiceReference1
         Public Function findAllMessageTypes() As CalraVex.ServiceReference1.dalrebexMessageTypes()
             Dim inValue As CalraVex.ServiceReference1.findAllMessageTypesRequest = New CalraVex.ServiceReference1.findAllMessageTypesRequest()
             Dim retVal As CalraVex.ServiceReference1.findAllMessageTypesResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findAllMessageTypes(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1005,7 +1005,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.findMessageTypesByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findMessageTypesByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1020,7 +1020,7 @@ Namespace ServiceReference1
             Dim inValue As CalraVex.ServiceReference1.activateDalrebexAccountManuallyRequest = New CalraVex.ServiceReference1.activateDalrebexAccountManuallyRequest()
             inValue.vatCode = vatCode
             Dim retVal As CalraVex.ServiceReference1.activateDalrebexAccountManuallyResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).activateDalrebexAccountManually(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1039,7 +1039,7 @@ Namespace ServiceReference1
             inValue.senderDescription = senderDescription
             inValue.jobTypeId = jobTypeId
             Dim retVal As CalraVex.ServiceReference1.saveSenderNameResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).saveSenderName(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1056,7 +1056,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.senderNameId = senderNameId
             Dim retVal As CalraVex.ServiceReference1.deleteSenderNameResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).deleteSenderName(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1069,7 +1069,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.findSenderNamesByUserResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findSenderNamesByUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1086,7 +1086,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.bankTransaction = bankTransaction
             Dim retVal As CalraVex.ServiceReference1.persistBankTransactionStartResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).persistBankTransactionStart(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1104,7 +1104,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.bankTransaction = bankTransaction
             Dim retVal As CalraVex.ServiceReference1.persistBankTransactionCancelResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).persistBankTransactionCancel(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1121,7 +1121,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.sendDelayedJobResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).sendDelayedJob(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1138,7 +1138,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.putJobStateAsPendingResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).putJobStateAsPending(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1155,7 +1155,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.findJobReportByJobResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findJobReportByJob(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1172,7 +1172,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.messageReportId = messageReportId
             Dim retVal As CalraVex.ServiceReference1.findMessageReportResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findMessageReport(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1190,7 +1190,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobReportId = jobReportId
             Dim retVal As CalraVex.ServiceReference1.findMessageReportsByJobReportResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).findMessageReportsByJobReport(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1208,7 +1208,7 @@ Namespace ServiceReference1
             inValue.jobId = jobId
             inValue.stateId = stateId
             Dim retVal As CalraVex.ServiceReference1.countMessagesByJobAndStateResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).countMessagesByJobAndState(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1222,7 +1222,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.countTTSProcessingMessagesResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).countTTSProcessingMessages(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1239,7 +1239,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.retrieveTTSJobProgressResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).retrieveTTSJobProgress(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1256,7 +1256,7 @@ Namespace ServiceReference1
             inValue.password = password
             inValue.jobId = jobId
             Dim retVal As CalraVex.ServiceReference1.recallIncompleteMessagesByJobResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).recallIncompleteMessagesByJob(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1276,7 +1276,7 @@ Namespace ServiceReference1
             inValue.threshold = threshold
             inValue.enabled = enabled
             Dim retVal As CalraVex.ServiceReference1.updateWarnEmailResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).updateWarnEmail(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1293,7 +1293,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.getTTSStatisticsResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).getTTSStatistics(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1318,7 +1318,7 @@ Namespace ServiceReference1
             Dim retVal As CalraVex.ServiceReference1.createNewDalrebexUserByExternalIdResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).createNewDalrebexUserByExternalId(inValue)
             exitCode = retVal.exitCode
             errorDescription = retVal.errorDescription
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1358,7 +1358,7 @@ Namespace ServiceReference1
             inValue.username = username
             inValue.password = password
             Dim retVal As CalraVex.ServiceReference1.loginResponse = CType(Me,CalraVex.ServiceReference1.PMFWS).login(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1383,7 +1383,7 @@ Namespace ServiceReference1
             ' filled element by element. Whatever it pointed to before is no longer reachable
             ' through it.
             badIdsList = retVal.badIdsList
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
     
