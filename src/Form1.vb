@@ -91,7 +91,6 @@ Public Class Form1
                 WSOperations.sendToContacts(messageSenderName, messageType, messageText)
             End If
         End If
-        Me.Hide()
     End Sub
 
     ''' <summary>

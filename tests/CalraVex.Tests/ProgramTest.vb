@@ -103,7 +103,7 @@ Public MustInherit Class ProgramTest
     ''' Runs action, answering each message box that it opens with answer and handing each other
     ''' modal window to onDialog, which must close it. Returns the message boxes' texts.
     ''' </summary>
-    Protected Shared Function withDialogs(ByVal answer As DialogResult, ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
+    Friend Shared Function withDialogs(ByVal answer As DialogResult, ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         Dim handling As New List(Of Form)
         Dim timer As New Timer With {.Interval = 100}

@@ -104,9 +104,13 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub ExitAsksFirst()
+    Public Sub ExitAsksAndEndsOnlyWhenConfirmed()
         Dim texts = withDialogs(DialogResult.No, Sub() form1.tsmiExit.PerformClick())
         Assert.Equal({"Chiudere DALREBEX Client ? "}, texts)
         Assert.False(form1.IsDisposed)
+        ' Yes ends the whole process, so it is answered in a process of its own (ExitProgram).
+        Dim child = Process.Start(New ProcessStartInfo("mono", """" & GetType(ProgramTest).Assembly.Location & """") With {.UseShellExecute = False})
+        Assert.True(child.WaitForExit(60000))
+        Assert.Equal(0, child.ExitCode)
     End Sub
 End Class
