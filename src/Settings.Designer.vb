@@ -27,9 +27,9 @@ Partial Class Settings
         '
         'txtWebServiceURL
         '
-        Me.txtWebServiceURL.Location = New System.Drawing.Point(150, 12)
+        Me.txtWebServiceURL.Location = New System.Drawing.Point(165, 12)
         Me.txtWebServiceURL.Name = "txtWebServiceURL"
-        Me.txtWebServiceURL.Size = New System.Drawing.Size(330, 20)
+        Me.txtWebServiceURL.Size = New System.Drawing.Size(315, 20)
         Me.txtWebServiceURL.TabIndex = 0
         '
         'Label2
@@ -41,7 +41,7 @@ Partial Class Settings
         '
         'txtUserName
         '
-        Me.txtUserName.Location = New System.Drawing.Point(150, 38)
+        Me.txtUserName.Location = New System.Drawing.Point(165, 38)
         Me.txtUserName.Name = "txtUserName"
         Me.txtUserName.Size = New System.Drawing.Size(200, 20)
         Me.txtUserName.TabIndex = 1
@@ -55,7 +55,7 @@ Partial Class Settings
         '
         'txtPassword
         '
-        Me.txtPassword.Location = New System.Drawing.Point(150, 64)
+        Me.txtPassword.Location = New System.Drawing.Point(165, 64)
         Me.txtPassword.Name = "txtPassword"
         Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPassword.Size = New System.Drawing.Size(200, 20)
@@ -64,7 +64,7 @@ Partial Class Settings
         'ckLaunchWithWindows
         '
         Me.ckLaunchWithWindows.AutoSize = True
-        Me.ckLaunchWithWindows.Location = New System.Drawing.Point(150, 92)
+        Me.ckLaunchWithWindows.Location = New System.Drawing.Point(165, 92)
         Me.ckLaunchWithWindows.Name = "ckLaunchWithWindows"
         Me.ckLaunchWithWindows.TabIndex = 3
         Me.ckLaunchWithWindows.Text = "Avvia con Windows"

@@ -17,10 +17,12 @@ Public MustInherit Class ProgramTest
     Private ReadOnly stub As Process
     ''' <summary>What the stand-in writes: its start line, then one line for each message sent.</summary>
     Private ReadOnly output As New List(Of String)
+    ''' <summary>The windows that the test reached, disposed with it whichever thread ends it.</summary>
+    Private ReadOnly windows As New List(Of Form)
     Private Shared ReadOnly messageBoxText As FieldInfo = GetType(Form).Assembly.GetType("System.Windows.Forms.MessageBox+MessageBoxForm").GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     Protected Sub New()
-        ' Service calls made from a test thread must not wait for that thread's message loop.
+        ' As the program's start does (My.Application.OnCreateMainForm).
         WindowsFormsSynchronizationContext.AutoInstall = False
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
@@ -66,15 +68,20 @@ Public MustInherit Class ProgramTest
     ''' <summary>The running window, as the program reaches it.</summary>
     Protected ReadOnly Property form1 As Form1
         Get
-            Return Global.CalraVex.My.MyProject.Forms.Form1
+            Return reached(Global.CalraVex.My.MyProject.Forms.Form1)
         End Get
     End Property
 
     Protected ReadOnly Property addressBook As AddressBook
         Get
-            Return Global.CalraVex.My.MyProject.Forms.AddressBook
+            Return reached(Global.CalraVex.My.MyProject.Forms.AddressBook)
         End Get
     End Property
+
+    Private Function reached(Of T As Form)(ByVal window As T) As T
+        If Not windows.Contains(window) Then windows.Add(window)
+        Return window
+    End Function
 
     ''' <summary>Shows the window as the program's start does, which logs in and preloads.</summary>
     Protected Function started() As Form1
@@ -130,11 +137,13 @@ Public MustInherit Class ProgramTest
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Global.CalraVex.My.MyProject.Forms.AddressBook = Nothing
-        Global.CalraVex.My.MyProject.Forms.Settings = Nothing
-        Global.CalraVex.My.MyProject.Forms.SplashScreen = Nothing
-        Global.CalraVex.My.MyProject.Forms.Form1 = Nothing
+        For Each window As Form In windows
+            ' A tray icon disposed while shown is finalized again at exit, where Mono fails.
+            If TypeOf window Is Form1 Then DirectCast(window, Form1).NotifyIcon1.Visible = False
+            window.Dispose()
+        Next
         service.Abort()
         stub.Kill()
     End Sub
 End Class
+
