@@ -22,8 +22,9 @@ Public MustInherit Class ProgramTest
     Private Shared ReadOnly messageBoxText As FieldInfo = GetType(Form).Assembly.GetType("System.Windows.Forms.MessageBox+MessageBoxForm").GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     Protected Sub New()
-        ' As the program's start does (My.Application.OnCreateMainForm).
-        WindowsFormsSynchronizationContext.AutoInstall = False
+        ' The program's own start, which makes Form1's default instance the main form.
+        GetType(WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Global.CalraVex.My.MyProject.Application, Nothing)
+        reached(Global.CalraVex.My.MyProject.Forms.Form1)
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
         Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
