@@ -4,11 +4,11 @@ Public Class AddressBook
     Private globalContactsLists() As dalrebexContactsLists
     Private globalContacts() As dalrebexContacts
     ''' <summary>
-    ''' One state string, IDLE, SHOW, EDIT or NEW, serves both the contact tab and the list tab.
-    ''' Clicks on the tree or on another tab's buttons overwrite it, so save routines read whichever
-    ''' mode was set last.
+    ''' The contact tab's state, IDLE, SHOW, EDIT or NEW; the list tab keeps its own in
+    ''' currentListState, so each save routine reads the mode of its own tab.
     ''' </summary>
     Private currentState As String
+    Private currentListState As String
 
 #Region " Tree Functions "
     ''' <summary>
@@ -157,18 +157,18 @@ Public Class AddressBook
     End Sub
 
     ''' <summary>
-    ''' The two group nodes are matched by their text before the parent test. Clicking the root or a
-    ''' group resets both tabs to IDLE.
+    ''' The two group nodes are matched by their text, one level below the root, before the parent
+    ''' test. Clicking the root or a group resets both tabs to IDLE.
     ''' </summary>
     Private Sub TreeView_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView.NodeMouseClick
         'Se si clicca su un nodo figlio...
         If e.Node.Parent Is Nothing = False Then
-            If e.Node.Text = "Contatti" Then
+            If e.Node.Text = "Contatti" And e.Node.Level = 1 Then
                 Me.TabControl.SelectTab(0)
                 Me.currentState = "IDLE"
                 setContactButtonsState(Me.currentState)
                 setListButtonsState(Me.currentState)
-            ElseIf e.Node.Text = "Liste" Then
+            ElseIf e.Node.Text = "Liste" And e.Node.Level = 1 Then
                 Me.TabControl.SelectTab(1)
                 Me.currentState = "IDLE"
                 setContactButtonsState(Me.currentState)
@@ -181,8 +181,8 @@ Public Class AddressBook
                 ' The node Name string is converted to Integer when it is passed to lookupContact.
                 initializeContact(Me.lookupContact(e.Node.Name))
             ElseIf e.Node.Parent.Text = "Liste" Then
-                currentState = "SHOW"
-                setListButtonsState(currentState)
+                currentListState = "SHOW"
+                setListButtonsState(currentListState)
                 Me.TabControl.SelectTab(1)
                 'Se è una lista lancio la funzione che carica i dati 
                 initializeList(Me.lookupList(e.Node.Name))
@@ -387,6 +387,7 @@ Public Class AddressBook
         Me.Cursor = Cursors.WaitCursor
         If currentState = "NEW" Then
             WSOperations.saveContact(contacttoSave)
+            txtContactId.Text = contacttoSave.contactId
         ElseIf currentState = "EDIT" Then
             WSOperations.updateContact(contacttoSave)
         End If
@@ -397,7 +398,7 @@ Public Class AddressBook
         WSOperations.preloadLists()
         refreshData()
         ' After a save, refreshData has rebuilt the tree and selected its root. The text fields
-        ' still hold the values just typed.
+        ' still hold the values just typed, and txtContactId the id of the contact saved.
         currentState = "SHOW"
         setContactButtonsState(Me.currentState)
     End Sub
@@ -406,9 +407,9 @@ Public Class AddressBook
         Dim listToSave As dalrebexContactsLists
         Dim ids() As Integer
         Dim newListId As Integer
-        If currentState = "NEW" Then
+        If currentListState = "NEW" Then
             listToSave = New dalrebexContactsLists
-        ElseIf currentState = "EDIT" Then
+        ElseIf currentListState = "EDIT" Then
             listToSave = lookupList(txtContactstListID.Text)
         End If
         listToSave.contactsListName = txtListName.Text
@@ -420,14 +421,15 @@ Public Class AddressBook
             ids(i) = ckListContacts.CheckedItems(i).dalrebexContact.contactId
         Next
         Me.Cursor = Cursors.WaitCursor
-        If currentState = "NEW" Then
+        If currentListState = "NEW" Then
             newListId = WSOperations.saveList(listToSave)
+            txtContactstListID.Text = newListId
             ' Contacts are bound only when saveList returned a positive id and at least one
             ' contact is ticked.
             If (newListId > 0 And ids.Length > 0) Then
                 WSOperations.bindContactsToList(newListId, ids)
             End If
-        ElseIf currentState = "EDIT" Then
+        ElseIf currentListState = "EDIT" Then
             ' In EDIT mode the whole checked set goes to bindContactsToList, even when it is
             ' empty.
             WSOperations.bindContactsToList(listToSave.contactsListId, ids)
@@ -436,8 +438,8 @@ Public Class AddressBook
         WSOperations.preloadContacts()
         WSOperations.preloadLists()
         refreshData()
-        currentState = "SHOW"
-        setListButtonsState(Me.currentState)
+        currentListState = "SHOW"
+        setListButtonsState(Me.currentListState)
     End Sub
 
     Private Sub cmdSaveContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveContact.Click
@@ -473,7 +475,8 @@ Public Class AddressBook
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        currentState = "SHOW"
+        ' A new contact that is cancelled leaves nothing shown, so nothing to edit or delete.
+        currentState = If(currentState = "NEW", "IDLE", "SHOW")
         setContactButtonsState(currentState)
         ' refreshData reloads the tree, but it does not restore the text fields that were being
         ' edited.
@@ -508,18 +511,18 @@ Public Class AddressBook
     End Sub
 
     Private Sub cmdEditList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEditList.Click
-        Me.currentState = "EDIT"
-        setListButtonsState(Me.currentState)
+        Me.currentListState = "EDIT"
+        setListButtonsState(Me.currentListState)
     End Sub
 
     Private Sub cmdNewList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNewList.Click
-        Me.currentState = "NEW"
-        setListButtonsState(Me.currentState)
+        Me.currentListState = "NEW"
+        setListButtonsState(Me.currentListState)
     End Sub
 
     Private Sub cmdCancelList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelList.Click
-        Me.currentState = "SHOW"
-        setListButtonsState(Me.currentState)
+        Me.currentListState = If(Me.currentListState = "NEW", "IDLE", "SHOW")
+        setListButtonsState(Me.currentListState)
         refreshData()
     End Sub
 

@@ -1,8 +1,10 @@
 Imports Microsoft.Win32
+Imports System.Security.Cryptography
 
 ''' <summary>
 ''' Holds the client settings kept under the current user's registry hive. Every value is a string,
-''' including the startup flag, which is compared against "1".
+''' including the startup flag, which is compared against "1". The password is kept protected for
+''' the current user (ProtectedData), as Base64.
 ''' </summary>
 Public Class DALREBEXClientConfig
     Dim REG_KEYS As String = "Software\\Plus\\DALREBEXClient\\Config"
@@ -27,6 +29,12 @@ Public Class DALREBEXClientConfig
         If Key IsNot Nothing Then
             dalrebexUserName = CType(Key.GetValue("dalrebexUserName", ""), String)
             dalrebexPassword = CType(Key.GetValue("dalrebexPassword", ""), String)
+            Try
+                dalrebexPassword = Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(dalrebexPassword), Nothing, DataProtectionScope.CurrentUser))
+            Catch ex As FormatException
+                ' A password saved before it was protected is read as it was typed.
+            Catch ex As CryptographicException
+            End Try
             dalrebexWebServiceURL = CType(Key.GetValue("dalrebexWebServiceURL", "http://sms-gateway.example/dalrebexWebService/PMFWS?wsdl"), String)
             logFileName = CType(Key.GetValue("LogFileName", "DALREBEXClient.log"), String)
             lastMessageType = CType(Key.GetValue("LastMessageType", "SMS"), String)
@@ -49,11 +57,12 @@ Public Class DALREBEXClientConfig
 
     Friend Sub saveConfiguration()
         Dim Key As RegistryKey = Registry.CurrentUser.OpenSubKey(REG_KEYS, True)
+        If Key IsNot Nothing Then Key.Close()
         ' CreateSubKey opens the key, or creates it when it does not exist, so saving also works
         ' on the first run.
         Key = Registry.CurrentUser.CreateSubKey(REG_KEYS)
         Key.SetValue("dalrebexUserName", dalrebexUserName)
-        Key.SetValue("dalrebexPassword", dalrebexPassword)
+        Key.SetValue("dalrebexPassword", Convert.ToBase64String(ProtectedData.Protect(Text.Encoding.UTF8.GetBytes(dalrebexPassword), Nothing, DataProtectionScope.CurrentUser)))
         Key.SetValue("dalrebexWebServiceURL", dalrebexWebServiceURL)
         Key.SetValue("LogFileName", logFileName)
         Key.SetValue("LastMessageType", lastMessageType)

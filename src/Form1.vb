@@ -43,6 +43,8 @@ Public Class Form1
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.WindowState = FormWindowState.Normal
         Me.Hide()
+        ' The user's close only sends the window back to the tray; Exit in the tray menu ends.
+        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
     End Sub
 
 

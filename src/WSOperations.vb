@@ -103,8 +103,9 @@ ErrorHandler:
         End If
         Functions.showTooltipInfo("Recupero l'elenco dei contatti...", "")
         contacts = dalrebexWS.getContacts(config.dalrebexUserName, config.dalrebexPassword)
+        ' No contacts come back as Nothing, which also empties the grid.
+        Form1.dgvContacts.Rows.Clear()
         If Not contacts Is Nothing Then
-            Form1.dgvContacts.Rows.Clear()
             For Each oneContact As dalrebexContacts In contacts
                 ' Declares indexes 0 to 5, six cells: a checkbox, id, last name, first name, phone
                 ' and email.
@@ -176,9 +177,9 @@ ErrorHandler:
         End If
         Functions.showTooltipInfo("Recupero le liste dei contatti...", "")
         contactsList = dalrebexWS.getContactsLists(config.dalrebexUserName, config.dalrebexPassword)
+        Form1.cboLists.Items.Clear()
         If Not contactsList Is Nothing Then
             Form1.cboLists.BeginUpdate()
-            Form1.cboLists.Items.Clear()
             For Each oneList As dalrebexContactsLists In contactsList
                 Form1.cboLists.Items.Add(oneList.contactsListName)
             Next
@@ -246,7 +247,8 @@ ErrorHandler:
         Dim contactsOnList As dalrebexContacts() = dalrebexWS.getContactsByContactsList(config.dalrebexUserName, config.dalrebexPassword, resolveListName(Form1.cboLists.SelectedItem))
         Dim dalrebexOneMsg As dalrebexMessages
         Dim dalrebexAllMessages As New Generic.List(Of dalrebexMessages)
-        For Each oneMember As dalrebexContacts In contactsOnList
+        ' A list with no members comes back as Nothing, and then no message is built.
+        For Each oneMember As dalrebexContacts In If(contactsOnList, New dalrebexContacts() {})
             dalrebexOneMsg = New dalrebexMessages
             dalrebexOneMsg.receivers = oneMember.phoneNumber
             dalrebexOneMsg.sender = messageSenderName
@@ -376,11 +378,12 @@ ErrorHandler:
 
     ''' <summary>
     ''' Creates the contact, then writes its list membership with a separate update on the stored
-    ''' copy. A positive result is the new contact's id.
+    ''' copy. A positive result is the new contact's id, which is also set on contact.
     ''' </summary>
     Friend Sub saveContact(ByVal contact As dalrebexContacts)
         Dim result As Integer = dalrebexWS.createContact(config.dalrebexUserName, config.dalrebexPassword, contact)
         If result > 0 Then
+            contact.contactId = result
             Dim newContact As dalrebexContacts = dalrebexWS.getContact(config.dalrebexUserName, config.dalrebexPassword, result)
             newContact.dalrebexContactsListsList = contact.dalrebexContactsListsList
             result = dalrebexWS.updateContact(config.dalrebexUserName, config.dalrebexPassword, newContact)

@@ -39,10 +39,7 @@ Public Class AddressBookTests
         Dim id As Integer = service.getContacts("demo", "demo").Single().contactId
         Assert.Equal({"Clienti"}, listsOf(id))
 
-        click(book, 0, "Rossi, Mario")
-        Assert.Equal("3331111111", book.txtPhone.Text)
-        Assert.Equal({True, False}, {book.ckListCollection.GetItemChecked(0), book.ckListCollection.GetItemChecked(1)})
-
+        ' Edit right after the save works on the contact just saved.
         book.cmdEditContact.PerformClick()
         book.txtPhone.Text = "3339999999"
         book.ckListCollection.SetItemChecked(0, False)
@@ -52,6 +49,8 @@ Public Class AddressBookTests
         Assert.Equal({"Fornitori"}, listsOf(id))
 
         click(book, 0, "Rossi, Mario")
+        Assert.Equal("3339999999", book.txtPhone.Text)
+        Assert.Equal({False, True}, {book.ckListCollection.GetItemChecked(0), book.ckListCollection.GetItemChecked(1)})
         Assert.Equal({"Confermi la cancellazione di 'Rossi, Mario' ?"}, withDialogs(DialogResult.Yes, Sub() book.cmdDeleteContact.PerformClick()))
         Assert.Null(service.getContacts("demo", "demo"))
         Assert.Empty(book.TreeView.Nodes(0).Nodes(0).Nodes)
@@ -72,10 +71,7 @@ Public Class AddressBookTests
         Assert.Equal("I clienti", list.contactsListDescription)
         Assert.Equal({mario}, membersOf(list.contactsListId))
 
-        click(book, 1, "Clienti")
-        Assert.Equal("I clienti", book.txtListDescription.Text)
-        Assert.Equal({True, False}, {book.ckListContacts.GetItemChecked(0), book.ckListContacts.GetItemChecked(1)})
-
+        ' Edit right after the save works on the list just saved.
         book.cmdEditList.PerformClick()
         book.ckListContacts.SetItemChecked(0, False)
         book.ckListContacts.SetItemChecked(1, True)
@@ -83,9 +79,52 @@ Public Class AddressBookTests
         Assert.Equal({anna}, membersOf(list.contactsListId))
 
         click(book, 1, "Clienti")
+        Assert.Equal("I clienti", book.txtListDescription.Text)
+        Assert.Equal({False, True}, {book.ckListContacts.GetItemChecked(0), book.ckListContacts.GetItemChecked(1)})
         Assert.Equal({"Confermi la cancellazione della lista 'Clienti' ?"}, withDialogs(DialogResult.Yes, Sub() book.cmdDeleteList.PerformClick()))
         Assert.Null(service.getContactsLists("demo", "demo"))
         Assert.Empty(book.TreeView.Nodes(0).Nodes(1).Nodes)
+    End Sub
+
+    <Fact>
+    Public Sub EachTabKeepsItsOwnEdit()
+        Dim mario = addContact("Mario", "Rossi", "3331111111")
+        Dim clienti = addList("Clienti")
+        Dim book = opened()
+        click(book, 0, "Rossi, Mario")
+        book.cmdEditContact.PerformClick()
+        book.txtPhone.Text = "3339999999"
+        book.TabControl.SelectedTab = book.tpListForm
+        book.cmdNewList.PerformClick()
+        book.cmdCancelList.PerformClick()
+        book.TabControl.SelectedTab = book.tpContactForm
+        book.cmdSaveContact.PerformClick()
+        Assert.Equal("3339999999", service.getContacts("demo", "demo").Single().phoneNumber)
+
+        click(book, 1, "Clienti")
+        book.cmdEditList.PerformClick()
+        book.ckListContacts.SetItemChecked(0, True)
+        book.TabControl.SelectedTab = book.tpContactForm
+        book.cmdNewContact.PerformClick()
+        book.TabControl.SelectedTab = book.tpListForm
+        book.cmdSaveList.PerformClick()
+        Assert.Single(service.getContactsLists("demo", "demo"))
+        Assert.Equal({mario}, membersOf(clienti.contactsListId))
+    End Sub
+
+    <Fact>
+    Public Sub CancellingANewRecordLeavesNothingToEditOrDelete()
+        addContact("Mario", "Rossi", "3331111111")
+        addList("Clienti")
+        Dim book = opened()
+        click(book, 0, "Rossi, Mario")
+        book.cmdNewContact.PerformClick()
+        book.cmdCancel.PerformClick()
+        Assert.False(book.cmdEditContact.Enabled Or book.cmdDeleteContact.Enabled)
+        click(book, 1, "Clienti")
+        book.cmdNewList.PerformClick()
+        book.cmdCancelList.PerformClick()
+        Assert.False(book.cmdEditList.Enabled Or book.cmdDeleteList.Enabled)
     End Sub
 
     <Fact>
@@ -128,5 +167,18 @@ Public Class AddressBookTests
                     End Sub)
         Assert.Equal({"Clienti"}, form.cboLists.Items.Cast(Of String))
         Assert.Equal("Rossi", form.dgvContacts.Rows(0).Cells(2).Value)
+
+        ' With the last contact and list deleted, the send window offers neither any more.
+        withDialogs(DialogResult.OK, Sub() form.cmdAddressBook.PerformClick(),
+                    Sub(dialog)
+                        Dim book = DirectCast(dialog, AddressBook)
+                        click(book, 0, "Rossi, Mario")
+                        withDialogs(DialogResult.Yes, Sub() book.cmdDeleteContact.PerformClick())
+                        click(book, 1, "Clienti")
+                        withDialogs(DialogResult.Yes, Sub() book.cmdDeleteList.PerformClick())
+                        book.Close()
+                    End Sub)
+        Assert.Empty(form.cboLists.Items)
+        Assert.Equal(0, form.dgvContacts.Rows.Count)
     End Sub
 End Class

@@ -1,7 +1,9 @@
 Imports Microsoft.Win32
 
 Public Class ConfigurationTests
-    Const CONFIG_KEY As String = "Software\Plus\DALREBEXClient\Config"
+    ' Named as the program names it: Mono folds the doubled backslashes on disk, but keeps the
+    ' values of each spelling of the name apart until its key is closed.
+    Const CONFIG_KEY As String = "Software\\Plus\\DALREBEXClient\\Config"
     Const RUN_KEY As String = "Software\Microsoft\Windows\CurrentVersion\Run"
 
     Private Function savedConfig(ByVal launchWithWindows As String) As DALREBEXClientConfig
@@ -29,6 +31,20 @@ Public Class ConfigurationTests
         Assert.Equal("SMS PRO", loaded.lastMessageType)
         Assert.Equal("Negozio", loaded.lastSenderName)
         Assert.Equal("0", loaded.LaunchWithWindows)
+        ' The password is not kept as it was typed.
+        Dim stored As String = Registry.CurrentUser.OpenSubKey(CONFIG_KEY).GetValue("dalrebexPassword")
+        Assert.False(String.IsNullOrEmpty(stored) OrElse stored.Contains("segreta"))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordSavedInPlainTextStillLoads()
+        savedConfig("0")
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(CONFIG_KEY, True)
+            key.SetValue("dalrebexPassword", "vecchia")
+        End Using
+        Dim loaded As New DALREBEXClientConfig
+        loaded.loadConfiguration()
+        Assert.Equal("vecchia", loaded.dalrebexPassword)
     End Sub
 
     <Fact>

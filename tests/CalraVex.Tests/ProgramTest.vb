@@ -19,6 +19,8 @@ Public MustInherit Class ProgramTest
     Private ReadOnly output As New List(Of String)
     ''' <summary>The windows that the test reached, disposed with it whichever thread ends it.</summary>
     Private ReadOnly windows As New List(Of Form)
+    ''' <summary>The windows being handed to an onDialog, which a nested withDialogs leaves alone.</summary>
+    Private Shared ReadOnly handling As New List(Of Form)
     Private Shared ReadOnly messageBoxText As FieldInfo = GetType(Form).Assembly.GetType("System.Windows.Forms.MessageBox+MessageBoxForm").GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     Protected Sub New()
@@ -113,7 +115,6 @@ Public MustInherit Class ProgramTest
     ''' </summary>
     Friend Shared Function withDialogs(ByVal answer As DialogResult, ByVal action As Action, Optional ByVal onDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
-        Dim handling As New List(Of Form)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()

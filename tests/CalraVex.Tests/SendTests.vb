@@ -88,5 +88,13 @@ Public Class SendTests
         Assert.Equal({"Errore: codice 5: Messaggio senza destinatario o senza testo"}, texts)
         Assert.Equal("Ciao", form.txtMessage.Text)
         Assert.True(form.Visible)
+        ' A list with no members comes back with no array at all.
+        addList("Vuota")
+        form.cmdRefreshData.PerformClick()
+        form.targetTabControl.SelectedIndex = 1
+        form.cboLists.SelectedItem = "Vuota"
+        texts = withDialogs(DialogResult.OK, Sub() form.cmdSend.PerformClick())
+        Assert.Equal({"Errore: codice 4: Nessun messaggio da inviare"}, texts)
+        Assert.True(form.Visible)
     End Sub
 End Class

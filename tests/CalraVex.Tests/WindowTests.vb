@@ -84,6 +84,11 @@ Public Class WindowTests
         form.cmdCancel.PerformClick()
         Assert.False(form.Visible)
         Assert.False(form.ShowInTaskbar)
+        ' Closing the window sends it back to the tray; the program goes on.
+        form.tsmiOpen.PerformClick()
+        form.Close()
+        Assert.False(form.IsDisposed)
+        Assert.False(form.Visible)
     End Sub
 
     <Fact>
