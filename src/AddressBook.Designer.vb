@@ -46,7 +46,7 @@ Partial Class AddressBook
         Me.Label1 = New System.Windows.Forms.Label
         Me.txtFirstName = New System.Windows.Forms.TextBox
         Me.tpListForm = New System.Windows.Forms.TabPage
-        Me.txtContactstListID = New System.Windows.Forms.TextBox
+        Me.txtContactsListID = New System.Windows.Forms.TextBox
         Me.Label31 = New System.Windows.Forms.Label
         Me.Label29 = New System.Windows.Forms.Label
         Me.txtListDescription = New System.Windows.Forms.TextBox
@@ -337,7 +337,7 @@ Partial Class AddressBook
         '
         'tpListForm
         '
-        Me.tpListForm.Controls.Add(Me.txtContactstListID)
+        Me.tpListForm.Controls.Add(Me.txtContactsListID)
         Me.tpListForm.Controls.Add(Me.Label31)
         Me.tpListForm.Controls.Add(Me.Label29)
         Me.tpListForm.Controls.Add(Me.txtListDescription)
@@ -357,13 +357,13 @@ Partial Class AddressBook
         Me.tpListForm.Text = "Lista"
         Me.tpListForm.UseVisualStyleBackColor = True
         '
-        'txtContactstListID
+        'txtContactsListID
         '
-        Me.txtContactstListID.Location = New System.Drawing.Point(32, 188)
-        Me.txtContactstListID.Name = "txtContactstListID"
-        Me.txtContactstListID.Size = New System.Drawing.Size(100, 20)
-        Me.txtContactstListID.TabIndex = 59
-        Me.txtContactstListID.Visible = False
+        Me.txtContactsListID.Location = New System.Drawing.Point(32, 188)
+        Me.txtContactsListID.Name = "txtContactsListID"
+        Me.txtContactsListID.Size = New System.Drawing.Size(100, 20)
+        Me.txtContactsListID.TabIndex = 59
+        Me.txtContactsListID.Visible = False
         '
         'Label31
         '
@@ -1083,5 +1083,5 @@ Partial Class AddressBook
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
     Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents txtContactstListID As System.Windows.Forms.TextBox
+    Friend WithEvents txtContactsListID As System.Windows.Forms.TextBox
 End Class

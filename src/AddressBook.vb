@@ -127,7 +127,7 @@ Public Class AddressBook
         listContacts = WSOperations.loadListContacts(oneList.contactsListId) 'richiama i contatti abbinati a una lista
         Me.Cursor = Cursors.Default
         If Not (oneList Is Nothing) Then
-            txtContactstListID.Text = oneList.contactsListId
+            txtContactsListID.Text = oneList.contactsListId
             txtListName.Text = oneList.contactsListName
             txtListDescription.Text = oneList.contactsListDescription
             hasContacts = Not (listContacts Is Nothing)
@@ -410,7 +410,7 @@ Public Class AddressBook
         If currentListState = "NEW" Then
             listToSave = New dalrebexContactsLists
         ElseIf currentListState = "EDIT" Then
-            listToSave = lookupList(txtContactstListID.Text)
+            listToSave = lookupList(txtContactsListID.Text)
         End If
         listToSave.contactsListName = txtListName.Text
         listToSave.contactsListDescription = txtListDescription.Text
@@ -423,7 +423,7 @@ Public Class AddressBook
         Me.Cursor = Cursors.WaitCursor
         If currentListState = "NEW" Then
             newListId = WSOperations.saveList(listToSave)
-            txtContactstListID.Text = newListId
+            txtContactsListID.Text = newListId
             ' Contacts are bound only when saveList returned a positive id and at least one
             ' contact is ticked.
             If (newListId > 0 And ids.Length > 0) Then
@@ -487,7 +487,7 @@ Public Class AddressBook
         ' Nothing is sent unless the user answers Yes.
         If (MsgBox("Confermi la cancellazione della lista '" + txtListName.Text + "' ?", vbQuestion + vbYesNo) = vbYes) Then
             ' The list id is passed as the text of the hidden field.
-            WSOperations.deleteList(txtContactstListID.Text)
+            WSOperations.deleteList(txtContactsListID.Text)
             WSOperations.preloadContacts()
             WSOperations.preloadLists()
             refreshData()

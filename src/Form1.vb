@@ -75,7 +75,7 @@ Public Class Form1
         tsmiOpen_Click(sender, e)
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMessage.TextChanged
+    Private Sub txtMessage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMessage.TextChanged
         ' For example, "Ciao" gives "car.4".
         lblCharCounter.Text = "car." & Len(txtMessage.Text)
     End Sub
