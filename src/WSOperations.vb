@@ -254,8 +254,7 @@ ErrorHandler:
             dalrebexOneMsg.sender = messageSenderName
             ' %FIRSTNAME% and %LASTNAME% are replaced in every place they occur. Text without
             ' placeholders goes out unchanged.
-            Dim tmp As String = messageText.Replace("%FIRSTNAME%", oneMember.firstName).Replace("%LASTNAME%", oneMember.lastName)
-            dalrebexOneMsg.messageText = tmp
+            dalrebexOneMsg.messageText = messageText.Replace("%FIRSTNAME%", oneMember.firstName).Replace("%LASTNAME%", oneMember.lastName)
             dalrebexAllMessages.Add(dalrebexOneMsg)
         Next
         Dim dalrebexMsgArray As dalrebexMessages()
@@ -308,8 +307,7 @@ ErrorHandler:
                 dalrebexOneMsg = New dalrebexMessages
                 dalrebexOneMsg.receivers = r.Cells(4).Value
                 dalrebexOneMsg.sender = messageSenderName
-                Dim tmp As String = messageText.Replace("%FIRSTNAME%", CType(r.Cells(3).Value, String)).Replace("%LASTNAME%", CType(r.Cells(2).Value, String))
-                dalrebexOneMsg.messageText = tmp
+                dalrebexOneMsg.messageText = messageText.Replace("%FIRSTNAME%", CType(r.Cells(3).Value, String)).Replace("%LASTNAME%", CType(r.Cells(2).Value, String))
                 dalrebexAllMessages.Add(dalrebexOneMsg)
             End If
         Next

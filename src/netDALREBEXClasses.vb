@@ -21,8 +21,7 @@ Public Class netDALREBEXContact
     Public Overrides Function ToString() As String
         ' VB's & operator treats a missing name as empty, so a contact with neither name shows a
         ' lone comma.
-        Dim myString = dalrebexContactObject.lastName & "," & dalrebexContactObject.firstName
-        Return myString
+        Return dalrebexContactObject.lastName & "," & dalrebexContactObject.firstName
     End Function
 End Class
 
@@ -46,7 +45,6 @@ Public Class netDALREBEXContactsList
     End Property
 
     Public Overrides Function ToString() As String
-        Dim myString = dalrebexListObject.contactsListName
-        Return myString
+        Return dalrebexListObject.contactsListName
     End Function
 End Class
