@@ -7,7 +7,7 @@ Imports System.Security.Cryptography
 ''' the current user (ProtectedData), as Base64.
 ''' </summary>
 Public Class DALREBEXClientConfig
-    Dim REG_KEYS As String = "Software\\Plus\\DALREBEXClient\\Config"
+    Dim REG_KEYS As String = "Software\Plus\DALREBEXClient\Config"
     Dim REG_MS_WIN_CV_RUN = "Software\Microsoft\Windows\CurrentVersion\Run"
 
     Friend dalrebexWebServiceURL As String

@@ -1,9 +1,9 @@
 Imports Microsoft.Win32
 
 Public Class ConfigurationTests
-    ' Named as the program names it: Mono folds the doubled backslashes on disk, but keeps the
-    ' values of each spelling of the name apart until its key is closed.
-    Const CONFIG_KEY As String = "Software\\Plus\\DALREBEXClient\\Config"
+    ' Named as the program names it: Mono keeps the values of each spelling of the name apart
+    ' until its key is closed.
+    Const CONFIG_KEY As String = "Software\Plus\DALREBEXClient\Config"
     Const RUN_KEY As String = "Software\Microsoft\Windows\CurrentVersion\Run"
 
     Private Function savedConfig(ByVal launchWithWindows As String) As DALREBEXClientConfig
